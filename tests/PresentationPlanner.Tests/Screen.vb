@@ -13,13 +13,18 @@ Friend Module Screen
    Private ReadOnly timers As New List(Of Timer)
 
    ''' <summary>
-   ''' Empties the group's folder, starts the program and takes steps on its Form5, which is closed
-   ''' after them if still shown. Returns when Program.Main does.
+   ''' The files in the group's folder: those with lower-case names, as the other names that
+   ''' stubs/drive-c.sh lays out are links to them.
+   ''' </summary>
+   Function FilesOfGroup() As String()
+      Return Directory.GetFiles(Folder).Where(Function(file) Path.GetFileName(file) = LCase(Path.GetFileName(file))).ToArray()
+   End Function
+
+   ''' <summary>
+   ''' Starts the program and takes steps on its Form5, which is closed after them if still
+   ''' shown. Returns when Program.Main does.
    ''' </summary>
    Sub Run(ByVal steps As Action(Of Form5))
-      For Each file As String In Directory.GetFiles(Folder)
-         If Path.GetFileName(file) = LCase(Path.GetFileName(file)) Then IO.File.Delete(file)
-      Next
       WhenOpen(steps)
       Try
          Program.Main()
@@ -102,3 +107,12 @@ Friend Module Screen
    End Function
 
 End Module
+
+''' <summary>Base of the tests that use the group's folder: each starts with the folder empty.</summary>
+Public MustInherit Class GroupFolderTests
+
+   Protected Sub New()
+      Array.ForEach(FilesOfGroup(), AddressOf IO.File.Delete)
+   End Sub
+
+End Class
