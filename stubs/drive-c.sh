@@ -4,8 +4,10 @@
 # The program uses fixed paths under C:\PresentationPlanner and lower-cases some of them, as
 # Windows does not care about case. Under Mono with MONO_IOMAP=all, backslashes become slashes,
 # C: stays a folder and case counts; Image.FromFile and Image.Save use the literal name with its
-# backslashes. So the real folders and files are in lower case, and every other spelling that the
-# program uses is a link to them. Each group's folder is made, as the registration page would.
+# backslashes, and so do File.Copy and FileStream where a file of that name exists (a link to a
+# missing file counts). So the real folders and files are in lower case, and every other spelling
+# that the program uses, literal names included, is a link to them. Each group's folder is made,
+# as the registration page would.
 set -e
 export LC_ALL=C.UTF-8
 photo="$(dirname "$0")/../src/Photo/no image.jpg"
@@ -23,8 +25,6 @@ for group in "$@"; do
    [ "$group" = "${group,,}" ] || ln -sfn "${group,,}" "c:/presentationplanner/data/$group"
    for name in Form5_message1.txt Form5_message2.txt Form5_image{1..6}.jpg Form6_image{1..6}.jpg; do
       ln -sfn "${name,,}" "$dir/$name"
-   done
-   for n in 1 2 3 4 5 6; do
-      ln -sfn "$dir/form5_image$n.jpg" "C:\\PresentationPlanner\\Data\\$group\\Form5_image$n.jpg"
+      ln -sfn "$dir/${name,,}" "C:\\PresentationPlanner\\Data\\$group\\$name"
    done
 done
