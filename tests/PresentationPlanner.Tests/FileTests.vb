@@ -43,7 +43,7 @@ Public Class FileTests
          If n <> 4 Then SavePicture(Folder & "form5_image" & n & ".jpg", New Size(10 + n, 10), Imaging.ImageFormat.Jpeg)
       Next
       IO.File.WriteAllText(Folder & "form5_message1.txt", "保存した書き出し")
-      Dim placeholder As Size = SizeOf("c:/presentationplanner/program/photo/no image.jpg")
+      Dim placeholder As Size = SizeOf(PlaceholderFile)
       Run(Sub(f5)
              f5.TextBox13.Text = Group
              Dim texts As List(Of String) = Answer(DialogResult.OK)
@@ -78,7 +78,7 @@ Public Class FileTests
       For Each n As Integer In {1, 2, 4}
          SavePicture(Folder & "form5_image" & n & ".jpg", Small, Imaging.ImageFormat.Jpeg)
       Next
-      Dim placeholder As Size = SizeOf("c:/presentationplanner/program/photo/no image.jpg")
+      Dim placeholder As Size = SizeOf(PlaceholderFile)
       Run(Sub(f5)
              f5.TextBox13.Text = Group
              f5.TextBox1.Text = "はじめの文"

@@ -2,7 +2,7 @@ Public Class NavigationTests
 
    <Fact>
    Sub StartShowsTheScenarioPageWithSixPlaceholdersAndNoGroupName()
-      Dim placeholder As Size = SizeOf("c:/presentationplanner/program/photo/no image.jpg")
+      Dim placeholder As Size = SizeOf(PlaceholderFile)
       Run(Sub(f5)
              Assert.Equal("ステップ４　シナリオ", f5.Text)
              Assert.Equal("", f5.TextBox13.Text)

@@ -2,7 +2,10 @@ Public Class PrintTests
 
    ' The print jobs that the PDF queue has taken, finished or not.
    Private Shared Function Jobs() As Integer
-      Return Command("lpstat", "-W all -o PDF").Split(ChrW(10)).Count(Function(line) line <> "")
+      Dim info As New ProcessStartInfo("lpstat", "-W all -o PDF") With {.UseShellExecute = False, .RedirectStandardOutput = True}
+      Using lpstat As Process = Process.Start(info)
+         Return lpstat.StandardOutput.ReadToEnd().Split(ChrW(10)).Count(Function(line) line <> "")
+      End Using
    End Function
 
    <Fact>

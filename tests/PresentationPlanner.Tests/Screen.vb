@@ -9,6 +9,8 @@ Friend Module Screen
    ''' <summary>The group that tests/run lays out with stubs/drive-c.sh, and its real folder.</summary>
    Public Const Group As String = "Group1"
    Public Const Folder As String = "c:/presentationplanner/data/group1/"
+   ''' <summary>The placeholder picture that stubs/drive-c.sh puts in the program's Photo folder.</summary>
+   Public Const PlaceholderFile As String = "c:/presentationplanner/program/photo/no image.jpg"
 
    Private ReadOnly timers As New List(Of Timer)
 
@@ -95,14 +97,6 @@ Friend Module Screen
    Function SizeOf(ByVal file As String) As Size
       Using picture As Image = Image.FromFile(file)
          Return picture.Size
-      End Using
-   End Function
-
-   ''' <summary>Runs a command of this machine to its end and returns what it printed.</summary>
-   Function Command(ByVal file As String, ByVal arguments As String) As String
-      Dim info As New ProcessStartInfo(file, arguments) With {.UseShellExecute = False, .RedirectStandardOutput = True}
-      Using started As Process = Process.Start(info)
-         Return started.StandardOutput.ReadToEnd()
       End Using
    End Function
 
