@@ -354,8 +354,7 @@ Partial Class Form5
         If Dir(prob1) = Nothing Then
             MsgBox("伝えたいこと１のファイルが見つかりません。", MsgBoxStyle.Exclamation)
         Else
-            ' The box is cleared first, so loading replaces its text. Button27 does not clear
-            ' TextBox3 to TextBox8 and appends instead.
+            ' The box is cleared first, so loading replaces its text, as Button27 does too.
             TextBox3.Clear()
             ' File numbers 2, 4, 6, 8, 10 and 12 are each closed before the next one is opened.
             ' Opening a number that is still open raises an error, so keep every FileOpen paired
@@ -500,9 +499,7 @@ Partial Class Form5
             If Dir(prob1) = Nothing Then
                 MsgBox("問題１のファイルが見つかりません。", MsgBoxStyle.Exclamation)
             Else
-                ' TextBox3 is not cleared, so the file's lines are added after what it already
-                ' holds, such as the designer text 事例１ or an earlier load. Pressing this button
-                ' twice shows the file twice.
+                TextBox3.Clear()
                 FileOpen(1, prob1, OpenMode.Input)
 
                 ' 1行単位の読込
@@ -523,8 +520,9 @@ Partial Class Form5
                 Dim fileStream As FileStream = New FileStream _
                     ("C:\PresentationPlanner\Data\" + saveName + "\Form5_image1.jpg", FileMode.Open, FileAccess.ReadWrite)
                 ' The FileStream above asks for ReadWrite access, so a read-only or locked image
-                ' file makes the open throw.
-                PictureBox9.Image = Image.FromStream(fileStream)
+                ' file makes the open throw. The box gets a copy, because an image read from a
+                ' stream needs that stream open for as long as it is drawn or saved.
+                PictureBox9.Image = New Bitmap(Image.FromStream(fileStream))
                 fileStream.Close()
 
             End If
@@ -533,6 +531,7 @@ Partial Class Form5
             If Dir(prob2) = Nothing Then
                 MsgBox("問題２のファイルが見つかりません。", MsgBoxStyle.Exclamation)
             Else
+                TextBox4.Clear()
                 FileOpen(3, prob2, OpenMode.Input)
 
                 ' 1行単位の読込
@@ -553,7 +552,7 @@ Partial Class Form5
                 ' 画像を読込む
                 Dim fileStream As FileStream = New FileStream _
                     ("C:\PresentationPlanner\Data\" + saveName + "\Form5_image2.jpg", FileMode.Open, FileAccess.ReadWrite)
-                PictureBox10.Image = Image.FromStream(fileStream)
+                PictureBox10.Image = New Bitmap(Image.FromStream(fileStream))
                 fileStream.Close()
             End If
 
@@ -561,6 +560,7 @@ Partial Class Form5
             If Dir(prob3) = Nothing Then
                 MsgBox("問題３のファイルが見つかりません。", MsgBoxStyle.Exclamation)
             Else
+                TextBox5.Clear()
                 FileOpen(5, prob3, OpenMode.Input)
 
                 ' 1行単位の読込
@@ -581,7 +581,7 @@ Partial Class Form5
                 ' 画像を読込む
                 Dim fileStream As FileStream = New FileStream _
                     ("C:\PresentationPlanner\Data\" + saveName + "\Form5_image3.jpg", FileMode.Open, FileAccess.ReadWrite)
-                PictureBox11.Image = Image.FromStream(fileStream)
+                PictureBox11.Image = New Bitmap(Image.FromStream(fileStream))
                 fileStream.Close()
             End If
 
@@ -589,6 +589,7 @@ Partial Class Form5
             If Dir(prob4) = Nothing Then
                 MsgBox("問題４のファイルが見つかりません。", MsgBoxStyle.Exclamation)
             Else
+                TextBox6.Clear()
                 FileOpen(7, prob4, OpenMode.Input)
 
                 ' 1行単位の読込
@@ -609,7 +610,7 @@ Partial Class Form5
                 ' 画像を読込む
                 Dim fileStream As FileStream = New FileStream _
                     ("C:\PresentationPlanner\Data\" + saveName + "\Form5_image4.jpg", FileMode.Open, FileAccess.ReadWrite)
-                PictureBox12.Image = Image.FromStream(fileStream)
+                PictureBox12.Image = New Bitmap(Image.FromStream(fileStream))
                 fileStream.Close()
             End If
 
@@ -617,6 +618,7 @@ Partial Class Form5
             If Dir(prob5) = Nothing Then
                 MsgBox("問題５のファイルが見つかりません。", MsgBoxStyle.Exclamation)
             Else
+                TextBox7.Clear()
                 FileOpen(9, prob5, OpenMode.Input)
 
                 ' 1行単位の読込
@@ -637,7 +639,7 @@ Partial Class Form5
                 ' 画像を読込む
                 Dim fileStream As FileStream = New FileStream _
                     ("C:\PresentationPlanner\Data\" + saveName + "\Form5_image5.jpg", FileMode.Open, FileAccess.ReadWrite)
-                PictureBox13.Image = Image.FromStream(fileStream)
+                PictureBox13.Image = New Bitmap(Image.FromStream(fileStream))
                 fileStream.Close()
             End If
 
@@ -645,6 +647,7 @@ Partial Class Form5
             If Dir(prob6) = Nothing Then
                 MsgBox("問題６のファイルが見つかりません。", MsgBoxStyle.Exclamation)
             Else
+                TextBox8.Clear()
                 FileOpen(11, prob6, OpenMode.Input)
 
                 ' 1行単位の読込
@@ -665,7 +668,7 @@ Partial Class Form5
                 ' 画像を読込む
                 Dim fileStream As FileStream = New FileStream _
                     ("C:\PresentationPlanner\Data\" + saveName + "\Form5_image6.jpg", FileMode.Open, FileAccess.ReadWrite)
-                PictureBox14.Image = Image.FromStream(fileStream)
+                PictureBox14.Image = New Bitmap(Image.FromStream(fileStream))
                 fileStream.Close()
             End If
 
@@ -676,8 +679,8 @@ Partial Class Form5
                 ' ファイルがある時は、テキストボックス１にファイルを読み込む
                 '実際の値をテキストボックス1に反映
                 TextBox1.Text = ""
-                ' Unlike TextBox3 to TextBox8, TextBox1 and TextBox2 are emptied first, so these
-                ' two reload by replacement.
+                ' Like TextBox3 to TextBox8, TextBox1 and TextBox2 are emptied first, so they
+                ' reload by replacement.
                 FileOpen(13, mess1, OpenMode.Input)
 
                 '１行づつ読み込み

@@ -37,7 +37,7 @@ Public Class FileTests
    End Sub
 
    <Fact>
-   Sub ReloadAddsTheCasesShowsThePicturesReplacesTheTextsAndReportsEachMissingFile()
+   Sub ReloadReplacesTheCasesAndTextsShowsThePicturesAndReportsEachMissingFile()
       For n As Integer = 1 To 6
          If n <> 2 Then IO.File.WriteAllText(Folder & "form3_probrem" & n & ".txt", "問題" & n)
          If n <> 4 Then SavePicture(Folder & "form5_image" & n & ".jpg", New Size(10 + n, 10), Imaging.ImageFormat.Jpeg)
@@ -49,9 +49,9 @@ Public Class FileTests
              Dim texts As List(Of String) = Answer(DialogResult.OK)
              f5.Button27.PerformClick()
              Assert.Equal({"問題２のファイルが見つかりません。", "材料４のファイルが見つかりません。", "「まとめ」のファイルが見つかりません。"}, texts)
-             Assert.Equal("事例１問題1" & vbCrLf, f5.TextBox3.Text)
+             Assert.Equal("問題1" & vbCrLf, f5.TextBox3.Text)
              Assert.Equal("事例２", f5.TextBox4.Text)
-             Assert.Equal("事例６問題6" & vbCrLf, f5.TextBox8.Text)
+             Assert.Equal("問題6" & vbCrLf, f5.TextBox8.Text)
              Assert.Equal({New Size(11, 10), New Size(12, 10), New Size(13, 10), placeholder, New Size(15, 10), New Size(16, 10)}, Slots(f5).Select(Function(slot) slot.Image.Size))
              Assert.Equal("保存した書き出し" & vbCrLf, f5.TextBox1.Text)
              Assert.Equal("まとめ", f5.TextBox2.Text)
