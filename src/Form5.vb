@@ -862,6 +862,8 @@ Partial Class Form5
                 If PictureBox9.Image Is Nothing Then
                     PictureBox9.Image = Image.FromFile("C:\PresentationPlanner\Program\Photo\no image.jpg")
                     PictureBox9.Image.Save("C:\PresentationPlanner\Data\" + saveName + "\Form5_image1.jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
+                    System.IO.File.Copy("C:\PresentationPlanner\Data\" + saveName + "\Form5_image1.jpg", _
+                                        "C:\PresentationPlanner\Data\" + saveName + "\Form6_image1.jpg", True)
                 Else
                     'コピー先に同一ファイルがあっても、上書きする
                     System.IO.File.Copy("C:\PresentationPlanner\Data\" + saveName + "\Form5_image1.jpg", _
@@ -871,14 +873,13 @@ Partial Class Form5
                 ' Any exception in the Try ends here with this message, whatever its cause: a
                 ' missing source file, a missing group folder or a locked file. Saving then goes
                 ' on with the next image.
-                MsgBox("画像１はすでに保存されています。", MsgBoxStyle.Exclamation)
+                MsgBox("画像１を保存できませんでした。", MsgBoxStyle.Exclamation)
             End Try
             ' PictureBox10の画像（Form5_image2）をForm6用にコピーする
             Try
-                ' Both branches copy Form5_image2.jpg to Form6_image2.jpg. The placeholder is only
-                ' put in the box and is not written to disk.
                 If PictureBox10.Image Is Nothing Then
                     PictureBox10.Image = Image.FromFile("C:\PresentationPlanner\Program\Photo\no image.jpg")
+                    PictureBox10.Image.Save("C:\PresentationPlanner\Data\" + saveName + "\Form5_image2.jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
                     'コピー先に同一ファイルがあっても、上書きする
                     System.IO.File.Copy("C:\PresentationPlanner\Data\" + saveName + "\Form5_image2.jpg", _
                                         "C:\PresentationPlanner\Data\" + saveName + "\Form6_image2.jpg", True)
@@ -888,23 +889,25 @@ Partial Class Form5
                                         "C:\PresentationPlanner\Data\" + saveName + "\Form6_image2.jpg", True)
                 End If
             Catch
-                MsgBox("画像２はすでに保存されています。", MsgBoxStyle.Exclamation)
+                MsgBox("画像２を保存できませんでした。", MsgBoxStyle.Exclamation)
             End Try
 
             ' PictureBox11の画像（Form5_image3）をForm6用にコピーする
             Try
-                ' When the box is empty, the placeholder is written as Form5_image3.jpg and no
-                ' Form6 copy is made on this pass. Images 1, 4, 5 and 6 follow the same pattern.
+                ' When the box is empty, the placeholder is written as Form5_image3.jpg and copied
+                ' to Form6_image3.jpg. All six images follow the same pattern.
                 If PictureBox11.Image Is Nothing Then
                     PictureBox11.Image = Image.FromFile("C:\PresentationPlanner\Program\Photo\no image.jpg")
                     PictureBox11.Image.Save("C:\PresentationPlanner\Data\" + saveName + "\Form5_image3.jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
+                    System.IO.File.Copy("C:\PresentationPlanner\Data\" + saveName + "\Form5_image3.jpg", _
+                                        "C:\PresentationPlanner\Data\" + saveName + "\Form6_image3.jpg", True)
                 Else
                     'コピー先に同一ファイルがあっても、上書きする。
                     System.IO.File.Copy("C:\PresentationPlanner\Data\" + saveName + "\Form5_image3.jpg", _
                                         "C:\PresentationPlanner\Data\" + saveName + "\Form6_image3.jpg", True)
                 End If
             Catch
-                MsgBox("画像３はすでに保存されています。", MsgBoxStyle.Exclamation)
+                MsgBox("画像３を保存できませんでした。", MsgBoxStyle.Exclamation)
             End Try
 
             ' PictureBox12の画像（Form5_image4）をForm6用にコピーする
@@ -912,13 +915,15 @@ Partial Class Form5
                 If PictureBox12.Image Is Nothing Then
                     PictureBox12.Image = Image.FromFile("C:\PresentationPlanner\Program\Photo\no image.jpg")
                     PictureBox12.Image.Save("C:\PresentationPlanner\Data\" + saveName + "\Form5_image4.jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
+                    System.IO.File.Copy("C:\PresentationPlanner\Data\" + saveName + "\Form5_image4.jpg", _
+                                        "C:\PresentationPlanner\Data\" + saveName + "\Form6_image4.jpg", True)
                 Else
                     'コピー先に同一ファイルがあっても、上書きする
                     System.IO.File.Copy("C:\PresentationPlanner\Data\" + saveName + "\Form5_image4.jpg", _
                                         "C:\PresentationPlanner\Data\" + saveName + "\Form6_image4.jpg", True)
                 End If
             Catch
-                MsgBox("画像４はすでに保存されています。", MsgBoxStyle.Exclamation)
+                MsgBox("画像４を保存できませんでした。", MsgBoxStyle.Exclamation)
             End Try
 
             ' PictureBox13の画像（Form5_image5）をForm6用にコピーする
@@ -926,13 +931,15 @@ Partial Class Form5
                 If PictureBox13.Image Is Nothing Then
                     PictureBox13.Image = Image.FromFile("C:\PresentationPlanner\Program\Photo\no image.jpg")
                     PictureBox13.Image.Save("C:\PresentationPlanner\Data\" + saveName + "\Form5_image5.jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
+                    System.IO.File.Copy("C:\PresentationPlanner\Data\" + saveName + "\Form5_image5.jpg", _
+                                        "C:\PresentationPlanner\Data\" + saveName + "\Form6_image5.jpg", True)
                 Else
                     'コピー先に同一ファイルがあっても、上書きする
                     System.IO.File.Copy("C:\PresentationPlanner\Data\" + saveName + "\Form5_image5.jpg", _
                                         "C:\PresentationPlanner\Data\" + saveName + "\Form6_image5.jpg", True)
                 End If
             Catch
-                MsgBox("画像５はすでに保存されています。", MsgBoxStyle.Exclamation)
+                MsgBox("画像５を保存できませんでした。", MsgBoxStyle.Exclamation)
             End Try
 
             ' PictureBox14の画像（Form5_image6）をForm6用にコピーする
@@ -940,13 +947,15 @@ Partial Class Form5
                 If PictureBox14.Image Is Nothing Then
                     PictureBox14.Image = Image.FromFile("C:\PresentationPlanner\Program\Photo\no image.jpg")
                     PictureBox14.Image.Save("C:\PresentationPlanner\Data\" + saveName + "\Form5_image6.jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
+                    System.IO.File.Copy("C:\PresentationPlanner\Data\" + saveName + "\Form5_image6.jpg", _
+                                        "C:\PresentationPlanner\Data\" + saveName + "\Form6_image6.jpg", True)
                 Else
                     'コピー先に同一ファイルがあっても、上書きする
                     System.IO.File.Copy("C:\PresentationPlanner\Data\" + saveName + "\Form5_image6.jpg", _
                                         "C:\PresentationPlanner\Data\" + saveName + "\Form6_image6.jpg", True)
                 End If
             Catch
-                MsgBox("画像６はすでに保存されています。", MsgBoxStyle.Exclamation)
+                MsgBox("画像６を保存できませんでした。", MsgBoxStyle.Exclamation)
             End Try
 
             ' テキストボックス1、2の文字列をファイルに書き込む

@@ -74,7 +74,7 @@ Public Class FileTests
    End Sub
 
    <Fact>
-   Sub SaveAllCopiesThePicturesRestoresClearedSlotsAndWritesTheTexts()
+   Sub SaveAllCopiesThePicturesSavesThePlaceholderForClearedSlotsReportsFailuresAndWritesTheTexts()
       For Each n As Integer In {1, 2, 4}
          SavePicture(Folder & "form5_image" & n & ".jpg", Small, Imaging.ImageFormat.Jpeg)
       Next
@@ -87,15 +87,16 @@ Public Class FileTests
              f5.Button14.PerformClick()
              Dim texts As List(Of String) = Answer(DialogResult.OK)
              f5.Button30.PerformClick()
-             Assert.Equal({Question, "画像５はすでに保存されています。", "画像６はすでに保存されています。"}, texts)
+             Assert.Equal({Question, "画像５を保存できませんでした。", "画像６を保存できませんでした。"}, texts)
              Assert.Equal(placeholder, f5.PictureBox10.Image.Size)
              Assert.Equal(placeholder, f5.PictureBox11.Image.Size)
           End Sub)
-      For Each n As Integer In {1, 2, 4}
+      For Each n As Integer In {1, 4}
          Assert.Equal(IO.File.ReadAllBytes(Folder & "form5_image" & n & ".jpg"), IO.File.ReadAllBytes(Folder & "form6_image" & n & ".jpg"))
       Next
-      Assert.Equal(placeholder, SizeOf(Folder & "form5_image3.jpg"))
-      Assert.False(IO.File.Exists(Folder & "form6_image3.jpg"))
+      For Each file As String In {"form5_image2.jpg", "form6_image2.jpg", "form5_image3.jpg", "form6_image3.jpg"}
+         Assert.Equal(placeholder, SizeOf(Folder & file))
+      Next
       Assert.Equal("はじめの文" & Environment.NewLine, IO.File.ReadAllText(Folder & "form5_message1.txt"))
       Assert.Equal("おわりの文" & Environment.NewLine, IO.File.ReadAllText(Folder & "form5_message2.txt"))
    End Sub
