@@ -726,9 +726,10 @@ Partial Class Form5
     ''' </summary>
     Private Sub CaptureScreen()
         Dim g As Graphics = Me.CreateGraphics()
-        ' A new bitmap replaces the previous capture each time. It is sized from Me.Size, the
-        ' outer form, which is at least as large as the client area copied below; a 1016 x 713
-        ' client area fits inside it.
+        ' A new bitmap replaces the previous capture, which is disposed, each time. It is sized
+        ' from Me.Size, the outer form, which is at least as large as the client area copied
+        ' below; a 1016 x 713 client area fits inside it.
+        If memoryImage5 IsNot Nothing Then memoryImage5.Dispose()
         memoryImage5 = New Bitmap(Me.Size.Width, Me.Size.Height, g)
         Dim memoryGraphics As Graphics = Graphics.FromImage(memoryImage5)
         Dim dc1 As IntPtr = g.GetHdc()
@@ -742,6 +743,8 @@ Partial Class Form5
         ' draw while its HDC is held.
         g.ReleaseHdc(dc1)
         memoryGraphics.ReleaseHdc(dc2)
+        g.Dispose()
+        memoryGraphics.Dispose()
     End Sub
 
    Private Sub Button28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button28.Click
