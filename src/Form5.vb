@@ -25,8 +25,7 @@ Partial Class Form5
         End Sub
 
    ''' <summary>
-   ''' Form6 is shown modally and Hide runs only after Form6 closes, so this form stays open behind
-   ''' it until then.
+   ''' This form is hidden while Form6 is shown modally, and shown again when Form6 closes.
    ''' </summary>
    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
       ' ステップ５　練習ページへ行く
@@ -42,10 +41,12 @@ Partial Class Form5
       f6.PictureBox7.Image = PictureBox13.Image
       f6.PictureBox8.Image = PictureBox14.Image
 
-            ' 次のフォームを表示する
-      f6.ShowDialog()
       '現在のフォームを非表示にする
       Hide()
+            ' 次のフォームを表示する
+      f6.ShowDialog()
+      '現在のフォームを再表示する
+      Show()
    End Sub
 
    ''' <summary>
@@ -58,10 +59,12 @@ Partial Class Form5
             '現在のフォームのTextBox13の値を次のフォームのTextBox13にセットする
       f4.TextBox13.Text = TextBox13.Text
 
-            ' 次のフォームを表示する
-      f4.ShowDialog()
       '現在のフォームを非表示にする
             Hide()
+            ' 次のフォームを表示する
+      f4.ShowDialog()
+      '現在のフォームを再表示する
+      Show()
 
    End Sub
 
