@@ -862,19 +862,16 @@ Partial Class Form5
             ' 画像がない場合は「no image」の画像を使う
             Try
                 ' Because Load gives every box the placeholder, Image is Nothing here only after
-                ' the matching clear button was pressed. The Else branch copies the JPEG file on
-                ' disk, not the picture now shown. So Form6_image1.jpg gets whatever was last
-                ' pasted, and if nothing was ever pasted the copy throws and the Catch runs.
+                ' the matching clear button was pressed. Otherwise the copy below takes the JPEG
+                ' file on disk, not the picture now shown. So Form6_image1.jpg gets whatever was
+                ' last pasted, and if nothing was ever pasted the copy throws and the Catch runs.
                 If PictureBox9.Image Is Nothing Then
                     PictureBox9.Image = Image.FromFile("C:\PresentationPlanner\Program\Photo\no image.jpg")
                     PictureBox9.Image.Save("C:\PresentationPlanner\Data\" + saveName + "\Form5_image1.jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
-                    System.IO.File.Copy("C:\PresentationPlanner\Data\" + saveName + "\Form5_image1.jpg", _
-                                        "C:\PresentationPlanner\Data\" + saveName + "\Form6_image1.jpg", True)
-                Else
-                    'コピー先に同一ファイルがあっても、上書きする
-                    System.IO.File.Copy("C:\PresentationPlanner\Data\" + saveName + "\Form5_image1.jpg", _
-                                        "C:\PresentationPlanner\Data\" + saveName + "\Form6_image1.jpg", True)
                 End If
+                'コピー先に同一ファイルがあっても、上書きする
+                System.IO.File.Copy("C:\PresentationPlanner\Data\" + saveName + "\Form5_image1.jpg", _
+                                    "C:\PresentationPlanner\Data\" + saveName + "\Form6_image1.jpg", True)
             Catch
                 ' Any exception in the Try ends here with this message, whatever its cause: a
                 ' missing source file, a missing group folder or a locked file. Saving then goes
@@ -886,14 +883,10 @@ Partial Class Form5
                 If PictureBox10.Image Is Nothing Then
                     PictureBox10.Image = Image.FromFile("C:\PresentationPlanner\Program\Photo\no image.jpg")
                     PictureBox10.Image.Save("C:\PresentationPlanner\Data\" + saveName + "\Form5_image2.jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
-                    'コピー先に同一ファイルがあっても、上書きする
-                    System.IO.File.Copy("C:\PresentationPlanner\Data\" + saveName + "\Form5_image2.jpg", _
-                                        "C:\PresentationPlanner\Data\" + saveName + "\Form6_image2.jpg", True)
-                Else
-                    'コピー先に同一ファイルがあっても、上書きする
-                    System.IO.File.Copy("C:\PresentationPlanner\Data\" + saveName + "\Form5_image2.jpg", _
-                                        "C:\PresentationPlanner\Data\" + saveName + "\Form6_image2.jpg", True)
                 End If
+                'コピー先に同一ファイルがあっても、上書きする
+                System.IO.File.Copy("C:\PresentationPlanner\Data\" + saveName + "\Form5_image2.jpg", _
+                                    "C:\PresentationPlanner\Data\" + saveName + "\Form6_image2.jpg", True)
             Catch
                 MsgBox("画像２を保存できませんでした。", MsgBoxStyle.Exclamation)
             End Try
@@ -905,13 +898,10 @@ Partial Class Form5
                 If PictureBox11.Image Is Nothing Then
                     PictureBox11.Image = Image.FromFile("C:\PresentationPlanner\Program\Photo\no image.jpg")
                     PictureBox11.Image.Save("C:\PresentationPlanner\Data\" + saveName + "\Form5_image3.jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
-                    System.IO.File.Copy("C:\PresentationPlanner\Data\" + saveName + "\Form5_image3.jpg", _
-                                        "C:\PresentationPlanner\Data\" + saveName + "\Form6_image3.jpg", True)
-                Else
-                    'コピー先に同一ファイルがあっても、上書きする。
-                    System.IO.File.Copy("C:\PresentationPlanner\Data\" + saveName + "\Form5_image3.jpg", _
-                                        "C:\PresentationPlanner\Data\" + saveName + "\Form6_image3.jpg", True)
                 End If
+                'コピー先に同一ファイルがあっても、上書きする。
+                System.IO.File.Copy("C:\PresentationPlanner\Data\" + saveName + "\Form5_image3.jpg", _
+                                    "C:\PresentationPlanner\Data\" + saveName + "\Form6_image3.jpg", True)
             Catch
                 MsgBox("画像３を保存できませんでした。", MsgBoxStyle.Exclamation)
             End Try
@@ -921,13 +911,10 @@ Partial Class Form5
                 If PictureBox12.Image Is Nothing Then
                     PictureBox12.Image = Image.FromFile("C:\PresentationPlanner\Program\Photo\no image.jpg")
                     PictureBox12.Image.Save("C:\PresentationPlanner\Data\" + saveName + "\Form5_image4.jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
-                    System.IO.File.Copy("C:\PresentationPlanner\Data\" + saveName + "\Form5_image4.jpg", _
-                                        "C:\PresentationPlanner\Data\" + saveName + "\Form6_image4.jpg", True)
-                Else
-                    'コピー先に同一ファイルがあっても、上書きする
-                    System.IO.File.Copy("C:\PresentationPlanner\Data\" + saveName + "\Form5_image4.jpg", _
-                                        "C:\PresentationPlanner\Data\" + saveName + "\Form6_image4.jpg", True)
                 End If
+                'コピー先に同一ファイルがあっても、上書きする
+                System.IO.File.Copy("C:\PresentationPlanner\Data\" + saveName + "\Form5_image4.jpg", _
+                                    "C:\PresentationPlanner\Data\" + saveName + "\Form6_image4.jpg", True)
             Catch
                 MsgBox("画像４を保存できませんでした。", MsgBoxStyle.Exclamation)
             End Try
@@ -937,13 +924,10 @@ Partial Class Form5
                 If PictureBox13.Image Is Nothing Then
                     PictureBox13.Image = Image.FromFile("C:\PresentationPlanner\Program\Photo\no image.jpg")
                     PictureBox13.Image.Save("C:\PresentationPlanner\Data\" + saveName + "\Form5_image5.jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
-                    System.IO.File.Copy("C:\PresentationPlanner\Data\" + saveName + "\Form5_image5.jpg", _
-                                        "C:\PresentationPlanner\Data\" + saveName + "\Form6_image5.jpg", True)
-                Else
-                    'コピー先に同一ファイルがあっても、上書きする
-                    System.IO.File.Copy("C:\PresentationPlanner\Data\" + saveName + "\Form5_image5.jpg", _
-                                        "C:\PresentationPlanner\Data\" + saveName + "\Form6_image5.jpg", True)
                 End If
+                'コピー先に同一ファイルがあっても、上書きする
+                System.IO.File.Copy("C:\PresentationPlanner\Data\" + saveName + "\Form5_image5.jpg", _
+                                    "C:\PresentationPlanner\Data\" + saveName + "\Form6_image5.jpg", True)
             Catch
                 MsgBox("画像５を保存できませんでした。", MsgBoxStyle.Exclamation)
             End Try
@@ -953,13 +937,10 @@ Partial Class Form5
                 If PictureBox14.Image Is Nothing Then
                     PictureBox14.Image = Image.FromFile("C:\PresentationPlanner\Program\Photo\no image.jpg")
                     PictureBox14.Image.Save("C:\PresentationPlanner\Data\" + saveName + "\Form5_image6.jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
-                    System.IO.File.Copy("C:\PresentationPlanner\Data\" + saveName + "\Form5_image6.jpg", _
-                                        "C:\PresentationPlanner\Data\" + saveName + "\Form6_image6.jpg", True)
-                Else
-                    'コピー先に同一ファイルがあっても、上書きする
-                    System.IO.File.Copy("C:\PresentationPlanner\Data\" + saveName + "\Form5_image6.jpg", _
-                                        "C:\PresentationPlanner\Data\" + saveName + "\Form6_image6.jpg", True)
                 End If
+                'コピー先に同一ファイルがあっても、上書きする
+                System.IO.File.Copy("C:\PresentationPlanner\Data\" + saveName + "\Form5_image6.jpg", _
+                                    "C:\PresentationPlanner\Data\" + saveName + "\Form6_image6.jpg", True)
             Catch
                 MsgBox("画像６を保存できませんでした。", MsgBoxStyle.Exclamation)
             End Try
