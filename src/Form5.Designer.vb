@@ -27,7 +27,7 @@ Partial Class Form5
         Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
         Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
         Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
-        Friend WithEvents Labe12 As System.Windows.Forms.Label
+        Friend WithEvents Label12 As System.Windows.Forms.Label
         Friend WithEvents Label11 As System.Windows.Forms.Label
         Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
         Friend WithEvents Button15 As System.Windows.Forms.Button
@@ -89,7 +89,7 @@ Partial Class Form5
             Me.TextBox2 = New System.Windows.Forms.TextBox
             Me.Button9 = New System.Windows.Forms.Button
             Me.Button10 = New System.Windows.Forms.Button
-            Me.Labe12 = New System.Windows.Forms.Label
+            Me.Label12 = New System.Windows.Forms.Label
             Me.Label11 = New System.Windows.Forms.Label
             Me.GroupBox3 = New System.Windows.Forms.GroupBox
             Me.PictureBox14 = New System.Windows.Forms.PictureBox
@@ -311,16 +311,16 @@ Partial Class Form5
             Me.Button10.Size = New System.Drawing.Size(64, 24)
             Me.Button10.TabIndex = 33
             '
-            'Labe12
+            'Label12
             '
-            Me.Labe12.BackColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
-            Me.Labe12.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-            Me.Labe12.Location = New System.Drawing.Point(8, 168)
-            Me.Labe12.Name = "Labe12"
-            Me.Labe12.Size = New System.Drawing.Size(72, 32)
-            Me.Labe12.TabIndex = 22
-            Me.Labe12.Text = "何を使って"
-            Me.Labe12.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+            Me.Label12.BackColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+            Me.Label12.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+            Me.Label12.Location = New System.Drawing.Point(8, 168)
+            Me.Label12.Name = "Label12"
+            Me.Label12.Size = New System.Drawing.Size(72, 32)
+            Me.Label12.TabIndex = 22
+            Me.Label12.Text = "何を使って"
+            Me.Label12.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
             '
             'Label11
             '
@@ -367,7 +367,7 @@ Partial Class Form5
             Me.GroupBox3.Controls.Add(Me.Button12)
             Me.GroupBox3.Controls.Add(Me.Button9)
             Me.GroupBox3.Controls.Add(Me.Button10)
-            Me.GroupBox3.Controls.Add(Me.Labe12)
+            Me.GroupBox3.Controls.Add(Me.Label12)
             Me.GroupBox3.Controls.Add(Me.Label11)
             Me.GroupBox3.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
             Me.GroupBox3.Location = New System.Drawing.Point(16, 240)
