@@ -79,8 +79,8 @@ Partial Class Form5
             Dim data As IDataObject
 
       data = Clipboard.GetDataObject()
-            Dim saveName1 As String
-            saveName1 = TextBox13.Text
+            Dim saveName As String
+            saveName = TextBox13.Text
       ' GetData returns Nothing when the clipboard holds no bitmap, for example after copying only
       ' text, and that leads to the message below.
       Dim bmp As Image = CType(data.GetData(DataFormats.Bitmap), Image)
@@ -89,7 +89,7 @@ Partial Class Form5
                 ' The group folder under Data must already exist, because Save does not create it
                 ' and throws if it is missing. Each paste overwrites Form5_image1.jpg, which
                 ' Button27 and Button30 read later.
-                PictureBox9.Image.Save("C:\PresentationPlanner\Data\" + saveName1 + "\Form5_image1.jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
+                PictureBox9.Image.Save("C:\PresentationPlanner\Data\" + saveName + "\Form5_image1.jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
             Else
                 MessageBox.Show("イメージがクリップボードにありません。", _
                     "クリップボード", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -101,12 +101,12 @@ Partial Class Form5
             Dim data As IDataObject
 
       data = Clipboard.GetDataObject()
-            Dim saveName2 As String
-            saveName2 = TextBox13.Text
+            Dim saveName As String
+            saveName = TextBox13.Text
       Dim bmp As Image = CType(data.GetData(DataFormats.Bitmap), Image)
             If Not bmp Is Nothing Then
                 PictureBox10.Image = bmp
-                PictureBox10.Image.Save("C:\PresentationPlanner\Data\" + saveName2 + "\Form5_image2.jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
+                PictureBox10.Image.Save("C:\PresentationPlanner\Data\" + saveName + "\Form5_image2.jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
             Else
                 MessageBox.Show("イメージがクリップボードにありません。", _
                     "クリップボード", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -118,12 +118,12 @@ Partial Class Form5
             Dim data As IDataObject
 
       data = Clipboard.GetDataObject()
-            Dim saveName1 As String
-            saveName1 = TextBox13.Text
+            Dim saveName As String
+            saveName = TextBox13.Text
             Dim bmp As Image = CType(data.GetData(DataFormats.Bitmap), Image)
             If Not bmp Is Nothing Then
                 PictureBox11.Image = bmp
-                PictureBox11.Image.Save("C:\PresentationPlanner\Data\" + saveName1 + "\Form5_image3.jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
+                PictureBox11.Image.Save("C:\PresentationPlanner\Data\" + saveName + "\Form5_image3.jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
             Else
                 MessageBox.Show("イメージがクリップボードにありません。", _
                     "クリップボード", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -136,12 +136,12 @@ Partial Class Form5
             Dim data As IDataObject
 
       data = Clipboard.GetDataObject()
-            Dim saveName1 As String
-            saveName1 = TextBox13.Text
+            Dim saveName As String
+            saveName = TextBox13.Text
             Dim bmp As Image = CType(data.GetData(DataFormats.Bitmap), Image)
             If Not bmp Is Nothing Then
                 PictureBox12.Image = bmp
-                PictureBox12.Image.Save("C:\PresentationPlanner\Data\" + saveName1 + "\Form5_image4.jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
+                PictureBox12.Image.Save("C:\PresentationPlanner\Data\" + saveName + "\Form5_image4.jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
             Else
                 MessageBox.Show("イメージがクリップボードにありません。", _
                     "クリップボード", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -153,12 +153,12 @@ Partial Class Form5
             Dim data As IDataObject
 
        data = Clipboard.GetDataObject()
-            Dim saveName1 As String
-            saveName1 = TextBox13.Text
+            Dim saveName As String
+            saveName = TextBox13.Text
             Dim bmp As Image = CType(data.GetData(DataFormats.Bitmap), Image)
             If Not bmp Is Nothing Then
                 PictureBox13.Image = bmp
-                PictureBox13.Image.Save("C:\PresentationPlanner\Data\" + saveName1 + "\Form5_image5.jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
+                PictureBox13.Image.Save("C:\PresentationPlanner\Data\" + saveName + "\Form5_image5.jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
             Else
                 MessageBox.Show("イメージがクリップボードにありません。", _
                     "クリップボード", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -171,12 +171,12 @@ Partial Class Form5
             Dim data As IDataObject
 
        data = Clipboard.GetDataObject()
-            Dim saveName1 As String
-            saveName1 = TextBox13.Text
+            Dim saveName As String
+            saveName = TextBox13.Text
             Dim bmp As Image = CType(data.GetData(DataFormats.Bitmap), Image)
             If Not bmp Is Nothing Then
                 PictureBox14.Image = bmp
-                PictureBox14.Image.Save("C:\PresentationPlanner\Data\" + saveName1 + "\Form5_image6.jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
+                PictureBox14.Image.Save("C:\PresentationPlanner\Data\" + saveName + "\Form5_image6.jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
             Else
                 MessageBox.Show("イメージがクリップボードにありません。", _
                     "クリップボード", MessageBoxButtons.OK, MessageBoxIcon.Information)
