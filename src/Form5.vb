@@ -293,14 +293,13 @@ Partial Class Form5
         'ＯＫボタンがクリックされたとき、ファイルに書き込む
         If result = DialogResult.OK Then
             'テキストボックスの文字列をファイルに書き込む
-            Dim str2 As String = TextBox2.Text
             Dim saveName As String
             saveName = TextBox13.Text
             Dim file As New System.IO.StreamWriter _
                 ("C:\PresentationPlanner\Data\" + saveName + "\Form5_message2.txt", False, System.Text.Encoding.Default)
             ' WriteLine adds a line break after the text, so the file always ends with one, even
             ' when the box is empty.
-            file.WriteLine(str2)
+            file.WriteLine(TextBox2.Text)
             file.Close()
         End If
         ''オープンしたファイルを閉じる
@@ -315,12 +314,11 @@ Partial Class Form5
         'ＯＫボタンがクリックされたとき、ファイルに書き込む
         If result = DialogResult.OK Then
             'テキストボックスの文字列をファイルに書き込む
-            Dim str1 As String = TextBox1.Text
             Dim saveName As String
             saveName = TextBox13.Text
             Dim file As New System.IO.StreamWriter _
                 ("C:\PresentationPlanner\Data\" + saveName + "\Form5_message1.txt", False, System.Text.Encoding.Default)
-            file.WriteLine(str1)
+            file.WriteLine(TextBox1.Text)
             file.Close()
         End If
         ''オープンしたファイルを閉じる
@@ -496,7 +494,7 @@ Partial Class Form5
 
         ' テキストボックスにグループ名が未設定なら、警告メッセージを表示する。
         If TextBox13.Text = vbNullString Then
-            Dim result As DialogResult = MessageBox.Show("グループの名前は何ですか？" + vbCrLf + "グループ名を入れてからもう一度やり直しましょう。" + vbCrLf + "登録がまだのときはメニューページに戻って登録しましょう。", "メッセージ", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            MessageBox.Show("グループの名前は何ですか？" + vbCrLf + "グループ名を入れてからもう一度やり直しましょう。" + vbCrLf + "登録がまだのときはメニューページに戻って登録しましょう。", "メッセージ", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         Else
             ' テキストボックス３に、問題１のファイルを読込む
             If Dir(prob1) = Nothing Then
@@ -855,8 +853,6 @@ Partial Class Form5
         If result = DialogResult.OK Then
             Dim saveName As String
             saveName = TextBox13.Text
-            Dim str4 As String = TextBox1.Text
-            Dim str5 As String = TextBox2.Text
 
             ' PictureBox9の画像（Form5_image1）をForm6用にコピーする
             ' 画像がない場合は「no image」の画像を使う
@@ -950,12 +946,12 @@ Partial Class Form5
                 ("C:\PresentationPlanner\Data\" + saveName + "\Form5_message1.txt", False, System.Text.Encoding.Default)
             ' The writer above is opened outside any Try, so a missing group folder throws there
             ' instead of showing a message. False means the file is overwritten, not appended.
-            file1.WriteLine(str4)
+            file1.WriteLine(TextBox1.Text)
             file1.Close()
 
             Dim file2 As New System.IO.StreamWriter _
                 ("C:\PresentationPlanner\Data\" + saveName + "\Form5_message2.txt", False, System.Text.Encoding.Default)
-            file2.WriteLine(str5)
+            file2.WriteLine(TextBox2.Text)
             file2.Close()
 
         End If
