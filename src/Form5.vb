@@ -736,9 +736,9 @@ Partial Class Form5
         Dim dc1 As IntPtr = g.GetHdc()
         Dim dc2 As IntPtr = memoryGraphics.GetHdc()
 
-        ' &HCC0020 is the GDI SRCCOPY raster operation, a plain pixel copy from dc1 to the
+        ' SourceCopy is the GDI SRCCOPY raster operation, a plain pixel copy from dc1 to the
         ' top-left corner of the bitmap.
-        BitBlt(dc2, 0, 0, Me.ClientRectangle.Width, Me.ClientRectangle.Height, dc1, 0, 0, &HCC0020)
+        BitBlt(dc2, 0, 0, Me.ClientRectangle.Width, Me.ClientRectangle.Height, dc1, 0, 0, CopyPixelOperation.SourceCopy)
 
         ' Each HDC is released so that its Graphics object can be used again; a Graphics cannot
         ' draw while its HDC is held.
