@@ -1,3 +1,5 @@
+' Stand-in for the page of step 3 (ステップ３), which is not part of this repository: it holds
+' only the group name that Form5 hands it.
 Partial Class Form4
 
         Public Sub New()

@@ -1,3 +1,5 @@
+' Stand-in for the page of step 5 (ステップ５　練習), which is not part of this repository: it
+' holds only the group name and the six pictures that Form5 hands it.
 Partial Class Form6
 
         Public Sub New()
